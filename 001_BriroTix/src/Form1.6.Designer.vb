@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlManagement As System.Windows.Forms.Panel
+    Friend WithEvents btnConifgure As System.Windows.Forms.Button
+    Friend WithEvents lblMgt As System.Windows.Forms.Label
+    Friend WithEvents btnConsistency As System.Windows.Forms.Button
+    Friend WithEvents btnRebuild As System.Windows.Forms.Button
+    Friend WithEvents btnObjects As System.Windows.Forms.Button
+    Friend WithEvents btnInitialize As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lblGuide As System.Windows.Forms.Label
+    Friend WithEvents pnlConfigure As System.Windows.Forms.Panel
+    Friend WithEvents btnSelectBootD As System.Windows.Forms.Button
+    Friend WithEvents btnClearConfig As System.Windows.Forms.Button
+    Friend WithEvents btnViewConfig As System.Windows.Forms.Button
+    Friend WithEvents btnNewConfig As System.Windows.Forms.Button
+    Friend WithEvents btnEasyConfig As System.Windows.Forms.Button
+    Friend WithEvents lblConfig As System.Windows.Forms.Label
+    Friend WithEvents pnlMgtDescription As System.Windows.Forms.Panel
+    Friend WithEvents lblMgtDescription As System.Windows.Forms.Label
+    Friend WithEvents pnlEasyConfig As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btnPort5 As System.Windows.Forms.Button
+    Friend WithEvents btnPort4 As System.Windows.Forms.Button
+    Friend WithEvents btnPort3 As System.Windows.Forms.Button
+    Friend WithEvents btnPort2 As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents pnlExit As System.Windows.Forms.Panel
+    Friend WithEvents btnExitNo As System.Windows.Forms.Button
+    Friend WithEvents btnExitYes As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents pnlNewConfig As System.Windows.Forms.Panel
+    Friend WithEvents btnConfigureNo As System.Windows.Forms.Button
+    Friend WithEvents btnConfigureYes As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents pnlClearConfig As System.Windows.Forms.Panel
+    Friend WithEvents btnClearNo As System.Windows.Forms.Button
+    Friend WithEvents btnClearYes As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lblConfigure As System.Windows.Forms.Label
+    Friend WithEvents pnlNothing As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents pnlSelectBootD As System.Windows.Forms.Panel
+    Friend WithEvents lblBootable As System.Windows.Forms.Label
+    Friend WithEvents pnlColor As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents pnlColor1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlColor2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents pnlExitColor As System.Windows.Forms.Panel
+End Class
