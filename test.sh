@@ -12,7 +12,7 @@ xvfb-run -a -s "-screen 0 1400x800x24" mono "$runner" \
   002_MITEVIA/tests/bin/Debug/net48/MITEVIA.Tests.dll -noshadow | tee "$log"
 status=${PIPESTATUS[0]}
 read -r total failed errors skipped < <(grep -E '^\s+\S+\s+Total: ' "$log" |
-  sed -E 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \3 \2 \4/' |
+  sed -E 's/.*Total: +([0-9]+), Errors: +([0-9]+), Failed: +([0-9]+), Skipped: +([0-9]+).*/\1 \3 \2 \4/' |
   awk '{t+=$1; f+=$2; e+=$3; s+=$4} END {print t+0, f+0, e+0, s+0}')
 rm -f "$log"
 echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"

@@ -1061,7 +1061,7 @@ Partial Public Class Form1
                         vd0Raid = 0
                     End If
                     lblRaidSize.Text = vd0SizeMeta.ToString
-                    lblStripeSize.Text = vd0StripeSizeMeta.ToString
+                    lblStripeSize.Text = selected.ToString
                 ElseIf vd0 = 1 And vd1 = 0 Then
                     pnlInitVD1.Visible = True
                     If selected = 2 Then
@@ -1074,7 +1074,7 @@ Partial Public Class Form1
                         vd0Raid = 0
                     End If
                     lblRaidSize1.Text = vd0SizeMeta.ToString
-                    lblStripeSize1.Text = vd0StripeSizeMeta.ToString
+                    lblStripeSize1.Text = selected.ToString
                 End If
                 ' All eleven combinations of two to four ports are listed, and selected >= 2 was
                 ' checked before, so f10size is always assigned on this path. f10size and
@@ -1140,7 +1140,6 @@ Partial Public Class Form1
                     End If
                     f10raid0 = f10size
                 End If
-                lblStripeSize.Text = selected.ToString
                 btnf10units.Text = "Units   = MB"
                 btnf10dwc.Text = "DWC     = Off"
                 btnf10ra.Text = "RA      = On"

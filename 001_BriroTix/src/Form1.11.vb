@@ -23,7 +23,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnBootable0_Click(sender As Object, e As EventArgs)
+    Private Sub btnBootable0_Click(sender As Object, e As EventArgs) Handles btnBootable0.Click
 
         pnlColorSelectBootable.BackColor = Color.White
         lblBootable.ForeColor = Color.White
@@ -49,21 +49,21 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnBootable0_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBootable0_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnBootable0.GotFocus
 
         btnBootable0.BackColor = Color.Silver
         btnBootable0.ForeColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnBootable0_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBootable0_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnBootable0.LostFocus
 
         btnBootable0.BackColor = Color.MediumBlue
         btnBootable0.ForeColor = Color.White
 
     End Sub
 
-    Private Sub btnBootable1_Click(sender As Object, e As EventArgs)
+    Private Sub btnBootable1_Click(sender As Object, e As EventArgs) Handles btnBootable1.Click
 
         pnlColorSelectBootable.BackColor = Color.White
         lblBootable.ForeColor = Color.White
@@ -87,14 +87,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnBootable1_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBootable1_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnBootable1.GotFocus
 
         btnBootable1.BackColor = Color.Silver
         btnBootable1.ForeColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnBootable1_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBootable1_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnBootable1.LostFocus
 
         btnBootable1.BackColor = Color.MediumBlue
         btnBootable1.ForeColor = Color.White
@@ -105,7 +105,7 @@ Partial Public Class Form1
     ''' The flag is set before focus moves to btnObjectInitialize, so btnObjectVD0_LostFocus sees it
     ''' as 1 and keeps this button highlighted as the chosen VD.
     ''' </summary>
-    Private Sub btnObjectVD0_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectVD0_Click(sender As Object, e As EventArgs) Handles btnObjectVD0.Click
         objectVD0Select = 1
         pnlColorObjectVD.BackColor = Color.White
         lblObjectVD.ForeColor = Color.White
@@ -119,7 +119,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnObjectVD0_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectVD0_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectVD0.GotFocus
         btnObjectVD0.ForeColor = Color.MediumBlue
         btnObjectVD0.BackColor = Color.Silver
         pnlMgtDescription.Visible = True
@@ -132,7 +132,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnObjectVD0_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectVD0_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectVD0.LostFocus
         ' When the flag is set, only the text color is changed; the Silver background from
         ' btnObjectVD0_GotFocus stays, so the chosen VD remains marked.
         If objectVD0Select = 0 Then
@@ -147,7 +147,7 @@ Partial Public Class Form1
     ''' As with VD 0, the flag must be set before btnObjectInitialize.Focus() so this button keeps
     ''' its highlight when it loses focus.
     ''' </summary>
-    Private Sub btnObjectVD1_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectVD1_Click(sender As Object, e As EventArgs) Handles btnObjectVD1.Click
         objectVD1Select = 1
         pnlColorObjectVD.BackColor = Color.White
         lblObjectVD.ForeColor = Color.White
@@ -160,7 +160,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnObjectVD1_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectVD1_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectVD1.GotFocus
         btnObjectVD1.ForeColor = Color.MediumBlue
         btnObjectVD1.BackColor = Color.Silver
         pnlMgtDescription.Visible = True
@@ -169,7 +169,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 135
     End Sub
 
-    Private Sub btnObjectVD1_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectVD1_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectVD1.LostFocus
         ' A selected VD keeps its Silver background and only recolors its text.
         If objectVD1Select = 0 Then
             btnObjectVD1.ForeColor = Color.White
@@ -182,7 +182,7 @@ Partial Public Class Form1
     ''' The flag is set before focus moves to btnInitQNo, so this button stays highlighted behind
     ''' the prompt. Focus starts on No, so pressing Enter right away declines.
     ''' </summary>
-    Private Sub btnObjectInitialize_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectInitialize_Click(sender As Object, e As EventArgs) Handles btnObjectInitialize.Click
         objectInitializeSelect = 1
         pnlInitializeQ.Visible = True
         pnlInitializeQ.BringToFront()
@@ -197,7 +197,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnObjectInitialize_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectInitialize_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectInitialize.GotFocus
         btnObjectInitialize.ForeColor = Color.MediumBlue
         btnObjectInitialize.BackColor = Color.Silver
         pnlMgtDescription.Visible = True
@@ -206,7 +206,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 150
     End Sub
 
-    Private Sub btnObjectInitialize_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectInitialize_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectInitialize.LostFocus
         If objectInitializeSelect = 0 Then
             btnObjectInitialize.ForeColor = Color.White
             btnObjectInitialize.BackColor = Color.MediumBlue
@@ -219,7 +219,7 @@ Partial Public Class Form1
     ''' The flag is set before focus moves to the No button, so this entry stays marked while the
     ''' prompt is open. No is the default answer.
     ''' </summary>
-    Private Sub btnObjectCheckCon_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectCheckCon_Click(sender As Object, e As EventArgs) Handles btnObjectCheckCon.Click
         objectCheckConsistencySelect = 1
         consistency = 1
         pnlObjectCheckConQ.Visible = True
@@ -234,7 +234,7 @@ Partial Public Class Form1
         pnlColorObjectCheckCon.BackColor = Color.Yellow
     End Sub
 
-    Private Sub btnObjectCheckCon_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckCon_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckCon.GotFocus
         btnObjectCheckCon.ForeColor = Color.MediumBlue
         btnObjectCheckCon.BackColor = Color.Silver
         pnlMgtDescription.Visible = True
@@ -243,7 +243,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnObjectCheckCon_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckCon_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckCon.LostFocus
         If objectCheckConsistencySelect = 0 Then
             btnObjectCheckCon.ForeColor = Color.White
             btnObjectCheckCon.BackColor = Color.MediumBlue
@@ -255,7 +255,7 @@ Partial Public Class Form1
     ''' The Disk WC flag and colors are reset here so a highlight left from an earlier visit to this
     ''' panel does not carry over.
     ''' </summary>
-    Private Sub btnObjectViewUpdateParam_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectViewUpdateParam_Click(sender As Object, e As EventArgs) Handles btnObjectViewUpdateParam.Click
         objectViewUpdateParameterSelect = 1
         objectDiskWCSelect = 0
 
@@ -279,7 +279,7 @@ Partial Public Class Form1
         btnVUPRaid.Focus()
     End Sub
 
-    Private Sub btnObjectViewUpdateParam_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectViewUpdateParam_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectViewUpdateParam.GotFocus
         btnObjectViewUpdateParam.ForeColor = Color.MediumBlue
         btnObjectViewUpdateParam.BackColor = Color.Silver
         pnlMgtDescription.Visible = True
@@ -288,7 +288,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnObjectViewUpdateParam_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectViewUpdateParam_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectViewUpdateParam.LostFocus
         If objectViewUpdateParameterSelect = 0 Then
             btnObjectViewUpdateParam.ForeColor = Color.White
             btnObjectViewUpdateParam.BackColor = Color.MediumBlue
@@ -297,7 +297,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnObjectCheckConQYes_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectCheckConQYes_Click(sender As Object, e As EventArgs) Handles btnObjectCheckConQYes.Click
         objectCheckConQYesSelect = 1
         pnlColorObjectCheckCon.BackColor = Color.White
         lblObjectCheckConQ.ForeColor = Color.White
@@ -330,13 +330,13 @@ Partial Public Class Form1
         pnlMgtDescription.Visible = False
     End Sub
 
-    Private Sub btnObjectCheckConQYes_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckConQYes_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckConQYes.GotFocus
         btnObjectCheckConQYes.ForeColor = Color.MediumBlue
         btnObjectCheckConQYes.BackColor = Color.Silver
 
     End Sub
 
-    Private Sub btnObjectCheckConQYes_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckConQYes_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckConQYes.LostFocus
         If objectCheckConQNoSelect = 0 Then
             btnObjectCheckConQYes.ForeColor = Color.White
             btnObjectCheckConQYes.BackColor = Color.MediumBlue
@@ -349,7 +349,7 @@ Partial Public Class Form1
     ''' Declining the prompt restores the yellow highlight on the VD submenu and returns focus to
     ''' the Check Consistency entry.
     ''' </summary>
-    Private Sub btnObjectCheckConQNo_Click(sender As Object, e As EventArgs)
+    Private Sub btnObjectCheckConQNo_Click(sender As Object, e As EventArgs) Handles btnObjectCheckConQNo.Click
 
         pnlColorObjectCheckCon.BackColor = Color.White
         lblObjectCheckConQ.ForeColor = Color.White
@@ -366,12 +366,12 @@ Partial Public Class Form1
         objectCheckConsistencySelect = 0
     End Sub
 
-    Private Sub btnObjectCheckConQNo_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckConQNo_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckConQNo.GotFocus
         btnObjectCheckConQNo.ForeColor = Color.MediumBlue
         btnObjectCheckConQNo.BackColor = Color.Silver
     End Sub
 
-    Private Sub btnObjectCheckConQNo_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnObjectCheckConQNo_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnObjectCheckConQNo.LostFocus
         If objectCheckConQNoSelect = 0 Then
             btnObjectCheckConQNo.ForeColor = Color.White
             btnObjectCheckConQNo.BackColor = Color.MediumBlue
@@ -380,7 +380,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPRaid_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPRaid_Click(sender As Object, e As EventArgs) Handles btnVUPRaid.Click
     End Sub
 
 
@@ -388,7 +388,7 @@ Partial Public Class Form1
     ''' This handler does not set pnlMgtDescription.Visible. The help text shows only if an earlier
     ''' handler, such as btnObjectViewUpdateParam_GotFocus, left the panel visible.
     ''' </summary>
-    Private Sub btnVUPRaid_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPRaid_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPRaid.GotFocus
         btnVUPRaid.ForeColor = Color.MediumBlue
         btnVUPRaid.BackColor = Color.Silver
 
@@ -401,16 +401,16 @@ Partial Public Class Form1
     ''' Unlike Disk WC and Read Ahead, this entry has no selected state, so its colors always revert
     ''' when it loses focus.
     ''' </summary>
-    Private Sub btnVUPRaid_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPRaid_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPRaid.LostFocus
         btnVUPRaid.ForeColor = Color.White
         btnVUPRaid.BackColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnVUPSize_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPSize_Click(sender As Object, e As EventArgs) Handles btnVUPSize.Click
     End Sub
 
-    Private Sub btnVUPSize_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPSize_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPSize.GotFocus
         btnVUPSize.ForeColor = Color.MediumBlue
         btnVUPSize.BackColor = Color.Silver
 
@@ -420,16 +420,16 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPSize_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPSize_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPSize.LostFocus
         btnVUPSize.ForeColor = Color.White
         btnVUPSize.BackColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnVUPStripeSize_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPStripeSize_Click(sender As Object, e As EventArgs) Handles btnVUPStripeSize.Click
     End Sub
 
-    Private Sub btnVUPStripeSize_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPStripeSize_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPStripeSize.GotFocus
         btnVUPStripeSize.ForeColor = Color.MediumBlue
         btnVUPStripeSize.BackColor = Color.Silver
 
@@ -439,16 +439,16 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPStripeSize_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPStripeSize_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPStripeSize.LostFocus
         btnVUPStripeSize.ForeColor = Color.White
         btnVUPStripeSize.BackColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnVUPStripes_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPStripes_Click(sender As Object, e As EventArgs) Handles btnVUPStripes.Click
     End Sub
 
-    Private Sub btnVUPStripes_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPStripes_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPStripes.GotFocus
         btnVUPStripes.ForeColor = Color.MediumBlue
         btnVUPStripes.BackColor = Color.Silver
 
@@ -458,16 +458,16 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPStripes_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPStripes_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPStripes.LostFocus
         btnVUPStripes.ForeColor = Color.White
         btnVUPStripes.BackColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnVUPState_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPState_Click(sender As Object, e As EventArgs) Handles btnVUPState.Click
     End Sub
 
-    Private Sub btnVUPState_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPState_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPState.GotFocus
         btnVUPState.ForeColor = Color.MediumBlue
         btnVUPState.BackColor = Color.Silver
 
@@ -476,16 +476,16 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnVUPState_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPState_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPState.LostFocus
         btnVUPState.ForeColor = Color.White
         btnVUPState.BackColor = Color.MediumBlue
 
     End Sub
 
-    Private Sub btnVUPSpans_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPSpans_Click(sender As Object, e As EventArgs) Handles btnVUPSpans.Click
     End Sub
 
-    Private Sub btnVUPSpans_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPSpans_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPSpans.GotFocus
         btnVUPSpans.ForeColor = Color.MediumBlue
         btnVUPSpans.BackColor = Color.Silver
 
@@ -495,7 +495,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPSpans_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPSpans_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPSpans.LostFocus
         btnVUPSpans.ForeColor = Color.White
         btnVUPSpans.BackColor = Color.MediumBlue
 
@@ -505,7 +505,7 @@ Partial Public Class Form1
     ''' The flag is set before a choice button takes focus, so this entry stays highlighted while
     ''' the On/Off panel is open.
     ''' </summary>
-    Private Sub btnVUPDiskWC_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPDiskWC_Click(sender As Object, e As EventArgs) Handles btnVUPDiskWC.Click
         objectDiskWCSelect = 1
 
         pnlAdapter0DWC.Visible = True
@@ -524,7 +524,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub btnVUPDiskWC_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPDiskWC_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPDiskWC.GotFocus
         btnVUPDiskWC.ForeColor = Color.MediumBlue
         btnVUPDiskWC.BackColor = Color.Silver
 
@@ -535,7 +535,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnVUPDiskWC_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPDiskWC_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPDiskWC.LostFocus
         If objectDiskWCSelect = 0 Then
             btnVUPDiskWC.ForeColor = Color.White
             btnVUPDiskWC.BackColor = Color.MediumBlue
@@ -547,7 +547,7 @@ Partial Public Class Form1
     ''' The flag is set before a choice button takes focus, so this entry keeps its highlight while
     ''' the panel is open.
     ''' </summary>
-    Private Sub btnVUPReadAhead_Click(sender As Object, e As EventArgs)
+    Private Sub btnVUPReadAhead_Click(sender As Object, e As EventArgs) Handles btnVUPReadAhead.Click
         objectReadAheadSelect = 1
 
 
@@ -565,7 +565,7 @@ Partial Public Class Form1
         lblViewUpdateParam.ForeColor = Color.White
     End Sub
 
-    Private Sub btnVUPReadAhead_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPReadAhead_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPReadAhead.GotFocus
         btnVUPReadAhead.ForeColor = Color.MediumBlue
         btnVUPReadAhead.BackColor = Color.Silver
         lblMgtDescription.Text = "Read Ahead Setting Of VD "
@@ -573,7 +573,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnVUPReadAhead_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnVUPReadAhead_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnVUPReadAhead.LostFocus
         If objectReadAheadSelect = 0 Then
             btnVUPReadAhead.ForeColor = Color.White
             btnVUPReadAhead.BackColor = Color.MediumBlue
@@ -617,7 +617,7 @@ Partial Public Class Form1
     ''' Each click toggles the span. Odd counts select it, so the 1st click shows "SPAN-1" and the
     ''' 2nd click clears it.
     ''' </summary>
-    Private Sub btnSpan_Click(sender As Object, e As EventArgs)
+    Private Sub btnSpan_Click(sender As Object, e As EventArgs) Handles btnSpan.Click
         spanSelect += 1
         If spanSelect Mod 2 = 1 Then
             spanSelected = 1
@@ -634,12 +634,12 @@ Partial Public Class Form1
     ''' GotFocus and LostFocus set the same DarkOrange background, so focus does not change this
     ''' button's appearance. Focus here hides the help panel.
     ''' </summary>
-    Private Sub btnSpan_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnSpan_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnSpan.GotFocus
         btnSpan.BackColor = Color.DarkOrange
         pnlMgtDescription.Visible = False
     End Sub
 
-    Private Sub btnSpan_LostFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub btnSpan_LostFocus(sender As System.Object, e As System.EventArgs) Handles btnSpan.LostFocus
         btnSpan.BackColor = Color.DarkOrange
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public Class Form1
     ''' 5. If no flag is set, nothing is assigned and only the panel is hidden and the menu
     ''' recolored.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnHotSpareYes.Click
 
         pnlHotSpare.Visible = False
 
@@ -686,7 +686,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button4_GotFocus(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnHotSpareYes.GotFocus
         btnHotSpareYes.ForeColor = Color.MediumBlue
         btnHotSpareYes.BackColor = Color.Silver
     End Sub

@@ -3,12 +3,12 @@ Partial Public Class Form1
 
 #Region "Initialize"
 
-    Private Sub Button4_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub Button4_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareYes.LostFocus
         btnHotSpareYes.ForeColor = Color.White
         btnHotSpareYes.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.Click
         pnlHotSpare.Visible = False
 
         ' Focus returns to the first port, checked from 2 to 5, whose hsp flag is set. Only that
@@ -31,13 +31,13 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button3_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub Button3_GotFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.GotFocus
         btnHotSpareNo.ForeColor = Color.MediumBlue
         btnHotSpareNo.BackColor = Color.Silver
     End Sub
 
 
-    Private Sub Button3_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub Button3_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.LostFocus
         btnHotSpareNo.ForeColor = Color.White
         btnHotSpareNo.BackColor = Color.MediumBlue
     End Sub
@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' Discards everything since the last save. Ports with a Lock or hotspare Lock return to
     ''' unselected, and disks whose Lock is still 0 are erased.
     ''' </summary>
-    Private Sub btnSaveConfigNo_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigNo_Click(sender As Object, e As System.EventArgs) Handles btnSaveConfigNo.Click
         pnlSaveConfig.Visible = False
         pnlInitialize.Visible = False
         pnlEasyConfig.Visible = False
@@ -106,17 +106,18 @@ Partial Public Class Form1
 
         End If
 
-        ' Only an unsaved second disk resets the count, leaving room for one new disk.
+        ' An unsaved second disk is dropped from the count, which then holds the first disk only
+        ' if it was kept.
         If vd1Lock = 0 Then
             vd1 = 0
             clearvd1()
-            vdCount = 1
+            vdCount = vd0
 
         End If
         vdPendingChange = 0
     End Sub
 
-    Private Sub btnSaveConfigNo_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigNo_GotFocus(sender As Object, e As System.EventArgs) Handles btnSaveConfigNo.GotFocus
         btnSaveConfigNo.ForeColor = Color.MediumBlue
         btnSaveConfigNo.BackColor = Color.Silver
 
@@ -128,12 +129,12 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnSaveConfigNo_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigNo_LostFocus(sender As Object, e As System.EventArgs) Handles btnSaveConfigNo.LostFocus
         btnSaveConfigNo.ForeColor = Color.White
         btnSaveConfigNo.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnSaveConfigYes_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigYes_Click(sender As Object, e As System.EventArgs) Handles btnSaveConfigYes.Click
         pnlSaveConfig.Visible = False
         pnlInitialize.Visible = False
         pnlEasyConfig.Visible = False
@@ -184,7 +185,7 @@ Partial Public Class Form1
         vdPendingChange = 0
     End Sub
 
-    Private Sub btnSaveConfigYes_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigYes_GotFocus(sender As Object, e As System.EventArgs) Handles btnSaveConfigYes.GotFocus
         btnSaveConfigYes.ForeColor = Color.MediumBlue
         btnSaveConfigYes.BackColor = Color.Silver
 
@@ -194,7 +195,7 @@ Partial Public Class Form1
         pnlMgtDescription.Width = 210
     End Sub
 
-    Private Sub btnSaveConfigYes_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveConfigYes_LostFocus(sender As Object, e As System.EventArgs) Handles btnSaveConfigYes.LostFocus
         btnSaveConfigYes.ForeColor = Color.White
         btnSaveConfigYes.BackColor = Color.MediumBlue
     End Sub
@@ -203,7 +204,7 @@ Partial Public Class Form1
 
 #Region "F10_VirtualDisk"
 
-    Private Sub btnf10Raid_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10Raid_Click(sender As Object, e As System.EventArgs) Handles btnf10Raid.Click
 
         f10raidselect = 1
         pnlf10raidselect.Visible = True
@@ -241,12 +242,12 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnf10Raid_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10Raid_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10Raid.GotFocus
         btnf10Raid.BackColor = Color.Silver
         btnf10Raid.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10Raid_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10Raid_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10Raid.LostFocus
         ' While this item's submenu is open, the text stays blue on the Silver left by GotFocus.
         ' The item still reads as chosen while focus is in the submenu.
         If f10raidselect = 0 Then
@@ -258,7 +259,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10units_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10units_Click(sender As Object, e As System.EventArgs) Handles btnf10units.Click
         pnlF10VDColor.BackColor = Color.White
         lblF10VDColor.ForeColor = Color.White
 
@@ -269,12 +270,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10units_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10units_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10units.GotFocus
         btnf10units.BackColor = Color.Silver
         btnf10units.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10units_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10units_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10units.LostFocus
         ' Same rule as the RAID item: the flag is cleared by the units choice, which then restores
         ' the normal colours.
         If f10unitsselect = 0 Then
@@ -286,21 +287,21 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10size_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10size_Click(sender As Object, e As System.EventArgs) Handles btnf10size.Click
 
     End Sub
 
-    Private Sub btnf10size_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10size_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10size.GotFocus
         btnf10size.BackColor = Color.Silver
         btnf10size.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10size_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10size_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10size.LostFocus
         btnf10size.ForeColor = Color.White
         btnf10size.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwc_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwc_Click(sender As Object, e As System.EventArgs) Handles btnf10dwc.Click
         pnlF10VDColor.BackColor = Color.White
         lblF10VDColor.ForeColor = Color.White
 
@@ -311,12 +312,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10dwc_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwc_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10dwc.GotFocus
         btnf10dwc.BackColor = Color.Silver
         btnf10dwc.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwc_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwc_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10dwc.LostFocus
         If f10dwcselect = 0 Then
             btnf10dwc.ForeColor = Color.White
             btnf10dwc.BackColor = Color.MediumBlue
@@ -326,7 +327,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10ra_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10ra_Click(sender As Object, e As System.EventArgs) Handles btnf10ra.Click
         pnlF10VDColor.BackColor = Color.White
         lblF10VDColor.ForeColor = Color.White
 
@@ -337,12 +338,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10ra_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10ra_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10ra.GotFocus
         btnf10ra.BackColor = Color.Silver
         btnf10ra.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10ra_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10ra_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10ra.LostFocus
         If f10raselect = 0 Then
             btnf10ra.ForeColor = Color.White
             btnf10ra.BackColor = Color.MediumBlue
@@ -351,7 +352,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnf10accept_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnf10accept_Click(sender As Object, e As System.EventArgs) Handles btnf10accept.Click
         pnlInitialize.Visible = False
         pnlF10VD.Visible = False
         easyConfig = 0
@@ -387,15 +388,15 @@ Partial Public Class Form1
         easySelectCounter = 0
 
         ' The first accepted disk fills the Object fields without a suffix, and any later one
-        ' fills the fields ending in 1, so only two disks are held. The vd0 meta variables serve
-        ' as scratch for both.
+        ' fills the fields ending in 1, so only two disks are held. Each disk has its own meta
+        ' variables.
         If vd0 = 0 Then
             vd0 = 1
             vd0RaidMeta = vd0Raid
             ObjectRaid = vd0RaidMeta
             ' The text test must match the units label exactly, spaces included. Any other text is
             ' treated as MB and converted.
-            If btnf10units.Text = "Units   = GB" Then
+            If btnf10units.Text = "Units   = GB" Or btnf10units.Text = "Units   = TB" Then
                 raidSizeString = btnf10size.Text
                 ' Strips the ten-character "Size    = " prefix written by the RAID and unit
                 ' handlers. Whatever follows it is kept as the size.
@@ -429,36 +430,35 @@ Partial Public Class Form1
 
         Else
             vd1 = 1
-            vd0RaidMeta = vd0Raid
-            ObjectRaid1 = vd0RaidMeta
-            If btnf10units.Text = "Units   = GB" Then
+            vd1RaidMeta = vd0Raid
+            ObjectRaid1 = vd1RaidMeta
+            If btnf10units.Text = "Units   = GB" Or btnf10units.Text = "Units   = TB" Then
                 raidSizeString = btnf10size.Text
                 raidSizeString = raidSizeString.Remove(0, 10)
-                vd0SizeMeta = (raidSizeString)
-                ObjectSize1 = vd0SizeMeta
+                vd1SizeMeta = (raidSizeString)
+                ObjectSize1 = vd1SizeMeta
             Else
                 raidSizeString = btnf10size.Text
                 raidSizeString = raidSizeString.Remove(0, 10)
                 raidSizeString = raidSizeString.Remove(6, 2)
                 raidSizeString = raidSizeString / 1024
-                vd0SizeMeta = (raidSizeString) + "GB"
-                ObjectSize1 = vd0SizeMeta
+                vd1SizeMeta = (raidSizeString) + "GB"
+                ObjectSize1 = vd1SizeMeta
             End If
 
-            vd0StripeMeta = "64 KB"
-            ObjectStripeSize1 = vd0StripeMeta
+            vd1StripeMeta = "64 KB"
+            ObjectStripeSize1 = vd1StripeMeta
 
-            vd0StripeSizeMeta = selected
-            ObjectStripes1 = vd0StripeSizeMeta
+            vd1StripeSizeMeta = selected
+            ObjectStripes1 = vd1StripeSizeMeta
 
-            vd0StatusMeta = "ONLINE"
+            vd1StatusMeta = "ONLINE"
 
             PrintVD()
 
         End If
 
-        ' vdCount rises once per accepted disk. The No path sets it back to 1 when the second disk
-        ' was not saved.
+        ' vdCount rises once per accepted disk. The No path sets it back to the disks it keeps.
         vdCount = vdCount + 1
 
         ' Reset so the next disk starts from zero. With 0, the RAID menu leaves button visibility
@@ -475,29 +475,29 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnf10accept_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10accept_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10accept.GotFocus
         btnf10accept.BackColor = Color.Silver
         btnf10accept.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10accept_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10accept_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10accept.LostFocus
         btnf10accept.ForeColor = Color.White
         btnf10accept.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10span_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10span_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10span.GotFocus
         btnf10span.BackColor = Color.Silver
         btnf10span.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10span_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10span_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10span.LostFocus
         btnf10span.ForeColor = Color.White
         btnf10span.BackColor = Color.MediumBlue
     End Sub
 
 #Region "RAID_Select"
 
-    Private Sub btnRaid0_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid0_Click(sender As Object, e As System.EventArgs) Handles btnRaid0.Click
         btnf10Raid.Text = "RAID    = 0"
         pnlf10raidselect.Visible = False
         f10raidselect = 0
@@ -514,17 +514,17 @@ Partial Public Class Form1
         lblF10VDColor.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub btnRaid0_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid0_GotFocus(sender As Object, e As System.EventArgs) Handles btnRaid0.GotFocus
         btnRaid0.BackColor = Color.Silver
         btnRaid0.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid0_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid0_LostFocus(sender As Object, e As System.EventArgs) Handles btnRaid0.LostFocus
         btnRaid0.ForeColor = Color.White
         btnRaid0.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid1_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid1_Click(sender As Object, e As System.EventArgs) Handles btnRaid1.Click
         btnf10Raid.Text = "RAID    = 1"
         pnlf10raidselect.Visible = False
         f10raidselect = 0
@@ -541,17 +541,17 @@ Partial Public Class Form1
         lblF10VDColor.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub btnRaid1_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid1_GotFocus(sender As Object, e As System.EventArgs) Handles btnRaid1.GotFocus
         btnRaid1.BackColor = Color.Silver
         btnRaid1.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid1_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid1_LostFocus(sender As Object, e As System.EventArgs) Handles btnRaid1.LostFocus
         btnRaid1.ForeColor = Color.White
         btnRaid1.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid10_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid10_Click(sender As Object, e As System.EventArgs) Handles btnRaid10.Click
         btnf10Raid.Text = "RAID    = 10"
         pnlf10raidselect.Visible = False
         f10raidselect = 0
@@ -566,17 +566,17 @@ Partial Public Class Form1
         lblF10VDColor.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub btnRaid10_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid10_GotFocus(sender As Object, e As System.EventArgs) Handles btnRaid10.GotFocus
         btnRaid10.BackColor = Color.Silver
         btnRaid10.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid10_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid10_LostFocus(sender As Object, e As System.EventArgs) Handles btnRaid10.LostFocus
         btnRaid10.ForeColor = Color.White
         btnRaid10.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid5_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid5_Click(sender As Object, e As System.EventArgs) Handles btnRAID5.Click
         btnf10Raid.Text = "RAID    = 5"
         pnlf10raidselect.Visible = False
         f10raidselect = 0
@@ -599,12 +599,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnRaid5_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid5_GotFocus(sender As Object, e As System.EventArgs) Handles btnRAID5.GotFocus
         btnRAID5.BackColor = Color.Silver
         btnRAID5.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnRaid5_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnRaid5_LostFocus(sender As Object, e As System.EventArgs) Handles btnRAID5.LostFocus
         btnRAID5.ForeColor = Color.White
         btnRAID5.BackColor = Color.MediumBlue
     End Sub
@@ -614,7 +614,7 @@ Partial Public Class Form1
 #Region "Units_Select"
 
 
-    Private Sub btnMB_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnMB_Click(sender As Object, e As System.EventArgs) Handles btnMB.Click
         pnlUnits.Visible = False
         f10unitsselect = 0
         btnf10size.Focus()
@@ -644,12 +644,12 @@ Partial Public Class Form1
         lblF10VDColor.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub btnMB_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnMB_GotFocus(sender As Object, e As System.EventArgs) Handles btnMB.GotFocus
         btnMB.BackColor = Color.Silver
         btnMB.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnMB_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnMB_LostFocus(sender As Object, e As System.EventArgs) Handles btnMB.LostFocus
         btnMB.ForeColor = Color.White
         btnMB.BackColor = Color.MediumBlue
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Sizes are kept in MB and shown in GB: 2048 becomes "2GB", and since "/" gives a Double, 1536
     ''' becomes "1.5GB".
     ''' </summary>
-    Private Sub btnGB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnGB_Click(sender As System.Object, e As System.EventArgs) Handles btnGB.Click
         ' Visible takes the Integer here, so 0 hides the panel and 1 shows it, as in the rest of
         ' this form.
         pnlUnits.Visible = 0
@@ -35,47 +35,47 @@ Partial Public Class Form1
     ''' Each option button turns silver while it has focus, and its LostFocus handler puts back the
     ''' white-on-blue colours.
     ''' </summary>
-    Private Sub btnGB_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnGB_GotFocus(sender As Object, e As System.EventArgs) Handles btnGB.GotFocus
         btnGB.BackColor = Color.Silver
         btnGB.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnGB_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnGB_LostFocus(sender As Object, e As System.EventArgs) Handles btnGB.LostFocus
         btnGB.ForeColor = Color.White
         btnGB.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnTB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnTB_Click(sender As System.Object, e As System.EventArgs) Handles btnTB.Click
         pnlUnits.Visible = 0
         f10unitsselect = 0
         btnf10size.Focus()
         btnf10units.ForeColor = Color.White
         btnf10units.BackColor = Color.MediumBlue
         If btnf10Raid.Text = "RAID    = 0" Then
-            btnf10size.Text = "Size    = " & (f10raid0 / 1024).ToString & "GB"
+            btnf10size.Text = "Size    = " & (f10raid0 / 1024 / 1024).ToString & "TB"
         ElseIf btnf10Raid.Text = "RAID    = 1" Then
-            btnf10size.Text = "Size    = " & (f10raid1 / 1024).ToString & "GB"
+            btnf10size.Text = "Size    = " & (f10raid1 / 1024 / 1024).ToString & "TB"
         ElseIf btnf10Raid.Text = "RAID    = 5" Then
-            btnf10size.Text = "Size    = " & (f10raid5 / 1024).ToString & "GB"
+            btnf10size.Text = "Size    = " & (f10raid5 / 1024 / 1024).ToString & "TB"
         ElseIf btnf10Raid.Text = "RAID    = 10" Then
-            btnf10size.Text = "Size    = " & (f10raid10 / 1024).ToString & "GB"
+            btnf10size.Text = "Size    = " & (f10raid10 / 1024 / 1024).ToString & "TB"
         End If
-        btnf10units.Text = "Units   = " & btnGB.Text
+        btnf10units.Text = "Units   = " & btnTB.Text
         pnlF10VDColor.BackColor = Color.Yellow
         lblF10VDColor.ForeColor = Color.Yellow
     End Sub
 
-    Private Sub btnTB_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnTB_GotFocus(sender As Object, e As System.EventArgs) Handles btnTB.GotFocus
         btnTB.BackColor = Color.Silver
         btnTB.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnTB_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnTB_LostFocus(sender As Object, e As System.EventArgs) Handles btnTB.LostFocus
         btnTB.ForeColor = Color.White
         btnTB.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwcYes_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnf10dwcYes_Click(sender As System.Object, e As System.EventArgs) Handles btnf10dwcYes.Click
         pnlf10DWC.Visible = 0
         btnf10ra.Focus()
         btnf10dwc.ForeColor = Color.White
@@ -93,17 +93,17 @@ Partial Public Class Form1
         btnf10dwc.Text = "DWC     = On"
     End Sub
 
-    Private Sub btnf10dwcYes_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwcYes_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10dwcYes.GotFocus
         btnf10dwcYes.BackColor = Color.Silver
         btnf10dwcYes.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwcYes_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwcYes_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10dwcYes.LostFocus
         btnf10dwcYes.ForeColor = Color.White
         btnf10dwcYes.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwcNo_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnf10dwcNo_Click(sender As System.Object, e As System.EventArgs) Handles btnf10dwcNo.Click
         pnlf10DWC.Visible = 0
         btnf10ra.Focus()
         btnf10dwc.ForeColor = Color.White
@@ -119,17 +119,17 @@ Partial Public Class Form1
         btnf10dwc.Text = "DWC     = Off"
     End Sub
 
-    Private Sub btnf10dwcNo_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwcNo_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10dwcNo.GotFocus
         btnf10dwcNo.BackColor = Color.Silver
         btnf10dwcNo.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10dwcNo_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10dwcNo_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10dwcNo.LostFocus
         btnf10dwcNo.ForeColor = Color.White
         btnf10dwcNo.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10raOff_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnf10raOff_Click(sender As System.Object, e As System.EventArgs) Handles btnf10raOff.Click
         pnlf10ra.Visible = 0
         btnf10accept.Focus()
         btnf10ra.ForeColor = Color.White
@@ -147,17 +147,17 @@ Partial Public Class Form1
         btnf10ra.Text = "RA      = Off"
     End Sub
 
-    Private Sub btnf10raOff_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10raOff_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10raOff.GotFocus
         btnf10raOff.BackColor = Color.Silver
         btnf10raOff.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10raOff_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10raOff_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10raOff.LostFocus
         btnf10raOff.ForeColor = Color.White
         btnf10raOff.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10raOn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnf10raOn_Click(sender As System.Object, e As System.EventArgs) Handles btnf10raOn.Click
         pnlf10ra.Visible = 0
         btnf10accept.Focus()
         btnf10ra.ForeColor = Color.White
@@ -173,12 +173,12 @@ Partial Public Class Form1
         btnf10ra.Text = "RA      = On"
     End Sub
 
-    Private Sub btnf10raOn_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10raOn_GotFocus(sender As Object, e As System.EventArgs) Handles btnf10raOn.GotFocus
         btnf10raOn.BackColor = Color.Silver
         btnf10raOn.ForeColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnf10raOn_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub btnf10raOn_LostFocus(sender As Object, e As System.EventArgs) Handles btnf10raOn.LostFocus
         btnf10raOn.ForeColor = Color.White
         btnf10raOn.BackColor = Color.MediumBlue
     End Sub
@@ -219,9 +219,9 @@ Partial Public Class Form1
         ElseIf vd0 = 1 And vd1 = 1 Then
             pnlInitVD1.Visible = 1
             lblVDNumber1.Text = "1"
-            lblRaidnumber1.Text = vd0RaidMeta.ToString
-            lblRaidSize1.Text = vd0SizeMeta.ToString
-            lblStripeSize1.Text = vd0StripeSizeMeta.ToString
+            lblRaidnumber1.Text = vd1RaidMeta.ToString
+            lblRaidSize1.Text = vd1SizeMeta.ToString
+            lblStripeSize1.Text = vd1StripeSizeMeta.ToString
         End If
     End Sub
 
@@ -235,6 +235,7 @@ Partial Public Class Form1
         vd0StripeSizeMeta = 0
         vd0StatusMeta = 0
         vd0 = 0
+        vd0Lock = 0
     End Sub
     Sub clearVD1()
         vd1RaidMeta = 0
@@ -243,6 +244,7 @@ Partial Public Class Form1
         vd1StripeSizeMeta = 0
         vd1StatusMeta = 0
         vd1 = 0
+        vd1Lock = 0
         pnlInitVD1.Visible = 0
     End Sub
     ''' <summary>

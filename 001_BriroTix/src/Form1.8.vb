@@ -418,7 +418,6 @@ Partial Public Class Form1
                 ObjectDiskWC1 = "Off"
             End If
 
-            ObjectDiskWC = btnDWCOff.Text
             pnlColorViewUpdateParam.BackColor = Color.Yellow
             lblViewUpdateParam.ForeColor = Color.Yellow
             objectDiskWCSelect = 0
@@ -458,7 +457,6 @@ Partial Public Class Form1
             ElseIf objectVD1Select = 1 Then
                 ObjectDiskWC1 = "On"
             End If
-            ObjectDiskWC = btnDWCOn.Text
             pnlColorViewUpdateParam.BackColor = Color.Yellow
             lblViewUpdateParam.ForeColor = Color.Yellow
             Call LoadViewUpdatePAramValues()
@@ -508,7 +506,6 @@ Partial Public Class Form1
 
             End If
 
-            ObjectReadAhead = btnDWCOff.Text
             pnlColorViewUpdateParam.BackColor = Color.Yellow
             lblViewUpdateParam.ForeColor = Color.Yellow
             objectReadAheadSelect = 0
@@ -548,7 +545,6 @@ Partial Public Class Form1
 
             End If
 
-            ObjectReadAhead = btnReadAheadOn.Text
             pnlColorViewUpdateParam.BackColor = Color.Yellow
             lblViewUpdateParam.ForeColor = Color.Yellow
             btnVUPReadAhead.Focus()
@@ -568,7 +564,7 @@ Partial Public Class Form1
         btnReadAheadOn.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub btnBiosStateEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBiosStateEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBiosStateEnable.Click
         pnlAdapter0BiosState.Visible = False
         btnAdapter0BiosState.Focus()
         ' The flag is cleared after the refocus, so the Bios State button's next LostFocus reverts
@@ -581,11 +577,11 @@ Partial Public Class Form1
         biosStateValue = btnBiosStateEnable.Text
         Call LoadAdapter0Values()
     End Sub
-    Private Sub btnBiosStateEnable_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBiosStateEnable_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBiosStateEnable.GotFocus
         btnBiosStateEnable.ForeColor = Color.MediumBlue
         btnBiosStateEnable.BackColor = Color.Silver
     End Sub
-    Private Sub btnBiosStateEnable_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBiosStateEnable_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBiosStateEnable.LostFocus
         btnBiosStateEnable.ForeColor = Color.White
         btnBiosStateEnable.BackColor = Color.MediumBlue
     End Sub
