@@ -870,7 +870,7 @@ namespace MITEVIA
             IEnumerable<HardDrive> globalHotspares = Drives.Where(d => d.HotspareGroup == -2);
 
             // This is checked before any change, so a RAID 0 drive is left offline in its group.
-            if (raidConfigUg.Level == RAID.Raid.Raid0) return;
+            if (raidConfigUg.Level == RAIDLevel.RAID0) return;
 
             if (hotspares != null)//replace with drive in config
             {
