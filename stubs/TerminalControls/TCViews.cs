@@ -149,7 +149,7 @@ namespace TerminalControls
                 bool selected = HasFocus && r.GetAttribute("selected") == "true";
                 Color fore = r.HasAttribute("textColor") ? Color.FromName(r.GetAttribute("textColor")) : TextColor;
                 string line = string.Join(" ", columns.Select(c => Cell(r.GetAttribute(c.Name), c.Width)));
-                DrawText(g, 0, row++, Fit(line), selected ? Back : fore, selected ? TextColorAlternate : Back);
+                DrawText(g, 0, row++, Fit(line), selected ? BackgroundColorActive : fore, selected ? BackgroundColorInactive : Back);
             }
         }
 
@@ -225,7 +225,7 @@ namespace TerminalControls
                 Color fore = node.HasAttribute("textColor") ? Color.FromName(node.GetAttribute("textColor")) : TextColor;
                 int indent = line.Length - node.GetAttribute("text").Length;
                 DrawText(g, 0, row, line.Substring(0, indent), fore, Back);
-                DrawText(g, indent, row, node.GetAttribute("text"), selected && HasFocus ? Back : fore, selected && HasFocus ? TextColorAlternate : Back);
+                DrawText(g, indent, row, node.GetAttribute("text"), selected && HasFocus ? BackgroundColorActive : fore, selected && HasFocus ? BackgroundColorInactive : Back);
             }
         }
     }
@@ -279,6 +279,8 @@ namespace TerminalControls
             Invalidate();
         }
 
+        protected override Color Fill { get { return BackgroundColorInactive; } }
+
         public void SwitchPage()
         {
             page = (page + 1) % PageCount;
@@ -311,15 +313,15 @@ namespace TerminalControls
         {
             int row = 0;
             if (!string.IsNullOrEmpty(TitlePageFormat))
-                DrawText(g, 0, row++, string.Format(TitlePageFormat, page + 1), Fore, Back);
+                DrawText(g, 0, row++, string.Format(TitlePageFormat, page + 1), TextColor, Fill);
             if (!string.IsNullOrEmpty(SubInfoText))
-                DrawText(g, 0, row++, SubInfoText, Fore, Back);
+                DrawText(g, 0, row++, SubInfoText, TextColor, Fill);
             foreach (string line in lines.Skip(page * RowsPerPage).Take(RowsPerPage))
-                DrawText(g, 0, row++, line, Fore, Back);
+                DrawText(g, 0, row++, line, TextColor, Fill);
             if (PageCount > 1 && !string.IsNullOrEmpty(PageTextFormat))
             {
                 int number = PageButton == PageButtonType.SingleButton ? (page + 1) % PageCount + 1 : page + 1;
-                DrawText(g, 0, Rows - 1, string.Format(PageTextFormat, number), Fore, Back);
+                DrawText(g, 0, Rows - 1, string.Format(PageTextFormat, number), HasFocus ? BackgroundColorInactive : TextColor, HasFocus ? BackgroundColorActive : Fill);
             }
         }
     }
