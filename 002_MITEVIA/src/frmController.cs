@@ -12,7 +12,7 @@ namespace MITEVIA
     /// Static controller-selection page: an 80x25 outer panel frames a 70x12 inner box holding one
     /// fixed controller line.
     /// </summary>
-    public class frmController : Form
+    public class frmController : HostedForm
     {
         
         private IContainer components;

@@ -9,7 +9,7 @@ using System.Windows.Forms;
 using System.Xml;
 
 namespace MITEVIA {
-    public partial class frmCopyback : Form, TerminalControls.ITerminalControl, IHardDrive {
+    public partial class frmCopyback : HostedForm, TerminalControls.ITerminalControl, IHardDrive {
         private XmlDocument m_DrivesXml;
         private XmlElement m_SelectedElement;
 

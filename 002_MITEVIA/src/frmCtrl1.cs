@@ -12,7 +12,7 @@ using System.Timers;
 
 namespace MITEVIA
 {
-    public partial class frmCtrl1 : Form, ITerminalControl, IPopupControl , IHardDrive 
+    public partial class frmCtrl1 : HostedForm, ITerminalControl, IPopupControl , IHardDrive 
     {
         #region Private Variables
 

@@ -10,7 +10,7 @@ using TerminalControls;
 
 namespace MITEVIA
 {
-    public partial class frmHotSpare : Form, ITerminalControl, IHardDrive
+    public partial class frmHotSpare : HostedForm, ITerminalControl, IHardDrive
     {
         private XmlDocument m_DrivesXml;
         private XmlElement m_SelectedElement;

@@ -11,7 +11,7 @@ using TerminalControls;
 
 namespace MITEVIA
 {
-    public partial class frmMegaRAID : Form, ITerminalControl, IPopupControl
+    public partial class frmMegaRAID : HostedForm, ITerminalControl, IPopupControl
     {
         /// <summary>
         /// The options document holds the table rows, and the row with selected='true' is the

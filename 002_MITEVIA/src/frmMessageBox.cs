@@ -13,7 +13,7 @@ namespace MITEVIA
     /// Keyboard-driven pop-up box whose answer is delivered only through the MessageBoxResult
     /// event, never through a DialogResult return.
     /// </summary>
-    public class frmMessageBox : Form, ITerminalControl
+    public class frmMessageBox : HostedForm, ITerminalControl
     {
         public delegate void MessageBoxResultHandler(DialogResult dialogResult);
         private MessageBoxResultHandler messageBoxResult;

@@ -10,7 +10,7 @@ using TerminalControls;
 
 namespace MITEVIA
 {
-    public partial class frmPD : Form, ITerminalControl, IPopupControl, IHardDrive
+    public partial class frmPD : HostedForm, ITerminalControl, IPopupControl, IHardDrive
     {
         #region IHardDrive Members
         private XmlDocument m_DrivesXml;

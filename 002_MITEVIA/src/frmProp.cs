@@ -7,7 +7,7 @@ using TerminalControls;
 
 namespace MITEVIA
 {
-    public partial class frmProp : Form, ITerminalControl, IHardDrive
+    public partial class frmProp : HostedForm, ITerminalControl, IHardDrive
     {
         /// <summary>
         /// Properties screen: a fixed list of controller properties in a paged view that Space or

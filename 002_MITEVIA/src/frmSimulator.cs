@@ -197,8 +197,8 @@ namespace MITEVIA
 
             // Only A to Z (65 to 90) and F1 to F12 (112 to 123) build a string. Any other key
             // returns null and never matches a shortcut.
-            if ((args.KeyValue >= 65 && args.KeyValue <= 90)
-                || (args.KeyValue >= 112 && args.KeyValue <= 123))
+            if (((int)args.KeyCode >= 65 && (int)args.KeyCode <= 90)
+                || ((int)args.KeyCode >= 112 && (int)args.KeyCode <= 123))
             {
                 // Example: Ctrl+N gives "N, Control". Reversed and joined this becomes "CTRL-N",
                 // matching "Ctrl-N".ToUpper().

@@ -16,7 +16,7 @@ namespace MITEVIA
     /// navigation methods move that attribute. One screen row is 28 px and one column is 15 px: the
     /// tree's 54 columns by 21 rows give 810 x 588.
     /// </summary>
-    public class frmVD : Form, ITerminalControl, IPopupControl, IHardDrive
+    public class frmVD : HostedForm, ITerminalControl, IPopupControl, IHardDrive
     {
         /// <summary>
         /// Rebuilt from Drives on every load or reload, so expand/collapse state and the current
@@ -1261,9 +1261,9 @@ namespace MITEVIA
         }
 
         /// <summary>
-        /// Restores the bar, drops the create form, and optionally reloads. It then shows an
-        /// initialisation message and/or opens hot spare management for the new group, as the
-        /// globals request.
+        /// Restores the bar, drops the create form, and optionally reloads. After a drive was
+        /// created, it then shows an initialisation message and/or opens hot spare management for
+        /// the new group, as the globals request.
         /// </summary>
         public void CloseCreateVD(bool toReload)
         {
@@ -1283,7 +1283,7 @@ namespace MITEVIA
                 (ParentForm as frmSimulator).ReloadForms();
             }
 
-            if (Globals.InitializeVD)
+            if (toReload && Globals.InitializeVD)
             {
                 TCUserControl pnlMessageBox = new TCUserControl { Location = new Point { X = 270, Y = 140 } };
 
@@ -1303,7 +1303,7 @@ namespace MITEVIA
             // addHotSpare reads the group id from m_SelectedElement, so a detached element
             // carrying "vd@<id>" stands in as the selection for the call. Only its attributes are
             // read.
-            if (Globals.ConfigureVD)
+            if (toReload && Globals.ConfigureVD)
             {
                 XmlDocument doc = new XmlDocument();
 

@@ -11,7 +11,7 @@ using TerminalControls;
 
 namespace MITEVIA 
 {
-    public partial class frmVDAdvanced : Form, ITerminalControl, IPopupControl
+    public partial class frmVDAdvanced : HostedForm, ITerminalControl, IPopupControl
     {
         private XmlDocument m_StripXml;
         private XmlDocument m_ReadXml;

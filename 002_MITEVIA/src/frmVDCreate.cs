@@ -17,7 +17,7 @@ namespace MITEVIA
     /// Screen for building a virtual drive from free physical drives. It keeps the drive table as
     /// an XML document, and MarkDrive changes its attributes in place.
     /// </summary>
-    public class frmVDCreate : Form, ITerminalControl, IPopupControl, IHardDrive
+    public class frmVDCreate : HostedForm, ITerminalControl, IPopupControl, IHardDrive
     {
         private XmlDocument m_DrivesXml;
         private XmlDocument m_RaidXml;

@@ -7,7 +7,7 @@ using TerminalControls;
 
 namespace MITEVIA
 {
-    public partial class frmVDProp : Form, ITerminalControl, IHardDrive
+    public partial class frmVDProp : HostedForm, ITerminalControl, IHardDrive
     {
         public frmVDProp()
         {
