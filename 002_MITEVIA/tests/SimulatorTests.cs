@@ -158,6 +158,18 @@ public class SimulatorTests : IDisposable
         return simulator.Drives.Single(d => d.SlotNumber == slot.ToString());
     }
 
+    /// <summary>The wizard's Advanced dialog, for a RAID-1 over the first two drives.</summary>
+    private void OpenAdvancedForRaid1()
+    {
+        TreeTo("Intel");
+        Key(System.Windows.Forms.Keys.Return);
+        Key(System.Windows.Forms.Keys.Return);
+        Menu("RAID-1");
+        TabTo("tvDrives");
+        Keys(System.Windows.Forms.Keys.Space, System.Windows.Forms.Keys.Space);
+        Answer("btnVDAdvanced");
+    }
+
     private void MakeGroup(string level, params int[] slots)
     {
         CreateVirtualDrive(level, slots);
@@ -343,13 +355,7 @@ public class SimulatorTests : IDisposable
     [Fact]
     public void AdvancedSettingsStoreTheStripSizeAndInitialization()
     {
-        TreeTo("Intel");
-        Key(System.Windows.Forms.Keys.Return);
-        Key(System.Windows.Forms.Keys.Return);
-        Menu("RAID-1");
-        TabTo("tvDrives");
-        Keys(System.Windows.Forms.Keys.Space, System.Windows.Forms.Keys.Space);
-        Answer("btnVDAdvanced");
+        OpenAdvancedForRaid1();
         Assert.IsType<frmVDAdvanced>(Dialog);
         Key(System.Windows.Forms.Keys.Return);
         Menu("64KB");
@@ -367,13 +373,7 @@ public class SimulatorTests : IDisposable
     [Fact]
     public void CancelledWizardAfterAdvancedReportsNothing()
     {
-        TreeTo("Intel");
-        Key(System.Windows.Forms.Keys.Return);
-        Key(System.Windows.Forms.Keys.Return);
-        Menu("RAID-1");
-        TabTo("tvDrives");
-        Keys(System.Windows.Forms.Keys.Space, System.Windows.Forms.Keys.Space);
-        Answer("btnVDAdvanced");
+        OpenAdvancedForRaid1();
         TabTo("cbxInitialize");
         Key(System.Windows.Forms.Keys.Space);
         Answer("OK");
