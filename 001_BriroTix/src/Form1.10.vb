@@ -168,7 +168,12 @@ Partial Public Class Form1
             ElseIf pnlEasyConfig.Visible = True And lblConfigure.Text = "Easy Configuration - ARRAY SELECTION MENU" Then
                 lblGuide.Text = "Use Cursor Keys To Navigate Between Items And Press Enter To Select An Option "
                 pnlEasyConfig.Visible = False
+                ' Drives chosen and not accepted into an array are dropped on leaving.
                 selected = 0
+                port2Select = 0
+                port3Select = 0
+                port4Select = 0
+                port5Select = 0
                 ' Pending hot-spare or VD changes turn Escape into a save prompt instead of
                 ' leaving the menu, with No focused. The VD0 row is shown only when vd0 is
                 ' nonzero.
@@ -270,8 +275,10 @@ Partial Public Class Form1
             ElseIf pnlInitialize.Visible = True And pnlInitializeQ.Visible = True Then
                 pnlInitializeQ.Visible = False
                 If initVD0select = 1 Then
+                    btnInitVD0.ForeColor = Color.MediumBlue
                     btnInitVD0.Focus()
                 ElseIf initVD1select = 1 Then
+                    btnInitVD1.ForeColor = Color.MediumBlue
                     btnInitVD1.Focus()
                 End If
                 initVD0select = 0

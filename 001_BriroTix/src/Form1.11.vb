@@ -187,6 +187,8 @@ Partial Public Class Form1
         pnlInitializeQ.Visible = True
         pnlInitializeQ.BringToFront()
         btnInitQNo.Focus()
+        Label28.Text = "Initialize?"
+        Label28.Location = New Point(89, Label28.Location.Y)
 
         initialize = 1
         pnlColorObjectVDs.BackColor = Color.White

@@ -43,8 +43,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Discards everything since the last save. Ports with a Lock or hotspare Lock return to
-    ''' unselected, and disks whose Lock is still 0 are erased.
+    ''' Discards everything since the last save. Ports locked since then (hspSave still 0) return
+    ''' to unselected, and disks whose Lock is still 0 are erased.
     ''' </summary>
     Private Sub btnSaveConfigNo_Click(sender As Object, e As System.EventArgs) Handles btnSaveConfigNo.Click
         pnlSaveConfig.Visible = False
@@ -71,28 +71,28 @@ Partial Public Class Form1
             btnNewConfig.Focus()
         End If
 
-        If port2Lock = 1 Or port2hspLock = 1 Then
+        If (port2Lock = 1 Or port2hspLock = 1) And port2hspSave = 0 Then
             port2hsp = 0
             port2hspLock = 0
             port2Lock = 0
             port2Select = 0
         End If
 
-        If port3Lock = 1 Or port3hspLock = 1 Then
+        If (port3Lock = 1 Or port3hspLock = 1) And port3hspSave = 0 Then
             port3hsp = 0
             port3hspLock = 0
             port3Lock = 0
             port3Select = 0
         End If
 
-        If port4Lock = 1 Or port4hspLock = 1 Then
+        If (port4Lock = 1 Or port4hspLock = 1) And port4hspSave = 0 Then
             port4hsp = 0
             port4hspLock = 0
             port4Lock = 0
             port4Select = 0
         End If
 
-        If port5Lock = 1 Or port5hspLock = 1 Then
+        If (port5Lock = 1 Or port5hspLock = 1) And port5hspSave = 0 Then
             port5hsp = 0
             port5hspLock = 0
             port5Lock = 0

@@ -412,10 +412,13 @@ exits:
         pnlInitializeQ.Visible = False
 
         ' The flags are read here to choose where focus returns, so the clears below must stay
-        ' after this If. objectInitializeSelect is cleared only on its own branch.
+        ' after this If. The row is unmarked first, as its flag is cleared below.
+        ' objectInitializeSelect is cleared only on its own branch.
         If initVD0select = 1 Then
+            btnInitVD0.ForeColor = Color.MediumBlue
             btnInitVD0.Focus()
         ElseIf initVD1select = 1 Then
+            btnInitVD1.ForeColor = Color.MediumBlue
             btnInitVD1.Focus()
         ElseIf objectInitializeSelect = 1 Then
             btnObjectInitialize.Focus()

@@ -135,6 +135,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub DrivesLeftWithEscAreNotKeptForTheNextArray()
+        Choose("btnConifgure")
+        Choose("btnEasyConfig")
+        SelectDrives(4)
+        Key(Keys.Escape)
+        Choose("btnEasyConfig")
+        SelectDrives(2, 3)
+        OpenVirtualDriveDialog()
+        Assert.Equal("Size    = 237464MB", C("btnf10size").Text)
+    End Sub
+
+    <Fact>
     Public Sub F2ShowsTheDriveAndF3TheConfiguredDrives()
         Choose("btnConifgure")
         Choose("btnEasyConfig")
@@ -286,6 +298,8 @@ Public Class Form1Tests
         Choose("btnEasyConfig")
         Assert.Equal("READY", C("btnPort4").Text)
         Assert.Equal("READY", C("btnPort5").Text)
+        SelectDrives(2)
+        Assert.Equal("ONLIN A00-00", C("btnPort2").Text)
     End Sub
 
     <Fact>
@@ -372,6 +386,14 @@ Public Class Form1Tests
         Key(Keys.Escape)
         Choose("btnInitialize")
         Assert.True(Shown("pnlInitialize2"))
+        Press(Keys.Space)
+        Key(Keys.F10)
+        Assert.True(Shown("pnlInitializeQ"))
+        Choose("btnInitQNo")
+        Press(Keys.Space)
+        Key(Keys.F10)
+        Assert.True(Shown("pnlInitializeQ"))
+        Key(Keys.Escape)
         Press(Keys.Space)
         Key(Keys.F10)
         Assert.True(Shown("pnlInitializeQ"))
@@ -475,6 +497,22 @@ Public Class Form1Tests
         Choose("btnObjectCheckConQYes")
         Assert.Equal("VD 0", C("lblVDCCNumber").Text)
         Assert.True(Shown("pnlCC"))
+    End Sub
+
+    <Fact>
+    Public Sub ObjectsVirtualDriveInitializeAsksToInitialize()
+        CreateVirtualDrive(True, 2, 3)
+        Key(Keys.Escape)
+        Choose("btnConsistency")
+        Press(Keys.Space)
+        Key(Keys.F10)
+        Choose("btnInitQNo")
+        Key(Keys.Escape)
+        Choose("btnObjects")
+        Choose("btnVirtualDrives")
+        Choose("btnObjectVD0")
+        Choose("btnObjectInitialize")
+        Assert.Equal("Initialize?", C("Label28").Text)
     End Sub
 
     <Fact>
