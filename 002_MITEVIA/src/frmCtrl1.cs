@@ -313,8 +313,8 @@ namespace MITEVIA
             //must recheck the spread text for validity
             int tempIntHolder;
 
-            // This runs when focus leaves a text box, so empty text (e.g. after backspacing every
-            // digit) becomes "0" before Apply can reach int.Parse.
+            // This runs when focus leaves a text box and before a save, so empty text (e.g. after
+            // backspacing every digit) becomes "0" before int.Parse.
             if (!int.TryParse(ActiveTerminalControl.Text, out tempIntHolder) || tempIntHolder == 0)
             {
                 ActiveTerminalControl.Text = "0";
@@ -539,8 +539,12 @@ namespace MITEVIA
             this.m_SelectedAlarmControlXml = (XmlElement)this.m_AlarmControlXml.SelectSingleNode("//choices[@text='" + cmbAlarmControl.Text + "']");
             this.m_SelectedAlarmControlXml.SetAttribute("selected", "true");
 
-            // int.Parse throws on empty text; the fields stay numeric because input accepts only
-            // digits and focus changes run ValidateField.
+            // The fields stay numeric: input accepts only digits, and ValidateField runs on the
+            // active text box here, as it does on focus changes.
+            if (ActiveTerminalControl is TCTextBox)
+            {
+                ValidateField();
+            }
             Controller.RebuildRate = int.Parse(tcTextBox1.Text);
             Controller.BGIRate = int.Parse(tcTextBox2.Text);
             Controller.CCRate = int.Parse(tcTextBox3.Text);

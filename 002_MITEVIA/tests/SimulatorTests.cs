@@ -310,6 +310,20 @@ public class SimulatorTests : IDisposable
     }
 
     [Fact]
+    public void CtrlSOnAnEmptiedRateStoresZeroAndTheScreenGoesOn()
+    {
+        Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
+        Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
+        TabTo("tcTextBox1");
+        Keys(System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back);
+        Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.S);
+        Assert.Equal(0, Controller.RebuildRate);
+        TabTo("tcTextBox1");
+        Keys(System.Windows.Forms.Keys.D5, System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.S);
+        Assert.Equal(5, Controller.RebuildRate);
+    }
+
+    [Fact]
     public void ControllerSettingsApplyAndCancel()
     {
         Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.P);
