@@ -29,9 +29,9 @@ namespace TerminalControls
         protected override void DrawContents(Graphics g)
         {
             if (Rows >= 3)
-                DrawFrame(g, new Rectangle(0, 0, Columns, Rows), false, Fore);
+                DrawFrame(g, new Rectangle(0, 0, Columns, Rows), false, InputFore);
             int inner = Rows >= 3 ? 1 : 0;
-            DrawText(g, inner, Rows / 2, Align(Text, Columns - 2 * inner), Fore, Back);
+            DrawText(g, inner, Rows / 2, Align(Text, Columns - 2 * inner), InputFore, Back);
         }
     }
 
@@ -41,7 +41,7 @@ namespace TerminalControls
         protected override void DrawContents(Graphics g)
         {
             string text = Text ?? string.Empty;
-            DrawText(g, 0, 0, text.PadRight(Columns).Substring(0, Columns), Fore, Back);
+            DrawText(g, 0, 0, text.PadRight(Columns).Substring(0, Columns), InputFore, Back);
         }
     }
 
@@ -71,7 +71,7 @@ namespace TerminalControls
 
         protected override void DrawContents(Graphics g)
         {
-            DrawText(g, 0, Rows / 2, (IsChecked ? "[X] " : "[ ] ") + Text, Fore, Back);
+            DrawText(g, 0, Rows / 2, (IsChecked ? "[X] " : "[ ] ") + Text, InputFore, Back);
         }
     }
 
