@@ -299,7 +299,7 @@ public class SimulatorTests : IDisposable
     }
 
     [Fact]
-    public void CtrlSOnControllerSettingsStoresTheRates()
+    public void CtrlSOnControllerSettingsStoresTheRatesAndAnEmptiedOneAsZero()
     {
         Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
         Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
@@ -307,15 +307,8 @@ public class SimulatorTests : IDisposable
         Keys(System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.D4, System.Windows.Forms.Keys.D2);
         Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.S);
         Assert.Equal(42, Controller.RebuildRate);
-    }
-
-    [Fact]
-    public void CtrlSOnAnEmptiedRateStoresZeroAndTheScreenGoesOn()
-    {
-        Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
-        Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.N);
         TabTo("tcTextBox1");
-        Keys(System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back);
+        Keys(System.Windows.Forms.Keys.Back, System.Windows.Forms.Keys.Back);
         Key(System.Windows.Forms.Keys.Control | System.Windows.Forms.Keys.S);
         Assert.Equal(0, Controller.RebuildRate);
         TabTo("tcTextBox1");
