@@ -29,9 +29,9 @@ namespace TerminalControls
         protected override void DrawContents(Graphics g)
         {
             if (Rows >= 3)
-                DrawFrame(g, new Rectangle(0, 0, Columns, Rows), false, InputFore);
+                DrawFrame(g, new Rectangle(0, 0, Columns, Rows), false, Fore);
             int inner = Rows >= 3 ? 1 : 0;
-            DrawText(g, inner, Rows / 2, Align(Text, Columns - 2 * inner), InputFore, Back);
+            DrawText(g, inner, Rows / 2, Align(Text, Columns - 2 * inner), Fore, Back);
         }
     }
 
