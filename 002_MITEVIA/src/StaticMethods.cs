@@ -140,17 +140,16 @@ namespace MITEVIA
         /// </summary>
         public static bool GetCharacter(Keys key, out char keyValue)
         {
-            int code = (int)key;
             keyValue = '\b';
 
             // Alphabetical keys
-            if(code >= 65 && code <= 90)
+            if(key >= Keys.A && key <= Keys.Z)
             {
                 keyValue = (char)key;
                 return true;
             }
             // Period key
-            if(code == 190)
+            if(key == Keys.OemPeriod)
             {
                 return false;
             }
@@ -160,13 +159,13 @@ namespace MITEVIA
                 return true;
             }
             // Spacebar
-            if(code == 32)
+            if(key == Keys.Space)
             {
                 keyValue = ' ';
                 return true;
             }
             // Dash key
-            if(code == 189)
+            if(key == Keys.OemMinus)
             {
                 keyValue = '-';
                 return true;

@@ -195,10 +195,10 @@ namespace MITEVIA
         {
             string keyArgs = null;
 
-            // Only A to Z (65 to 90) and F1 to F12 (112 to 123) build a string. Any other key
-            // returns null and never matches a shortcut.
-            if (((int)args.KeyCode >= 65 && (int)args.KeyCode <= 90)
-                || ((int)args.KeyCode >= 112 && (int)args.KeyCode <= 123))
+            // Only A to Z and F1 to F12 build a string. Any other key returns null and never
+            // matches a shortcut.
+            if ((args.KeyCode >= Keys.A && args.KeyCode <= Keys.Z)
+                || (args.KeyCode >= Keys.F1 && args.KeyCode <= Keys.F12))
             {
                 // Example: Ctrl+N gives "N, Control". Reversed and joined this becomes "CTRL-N",
                 // matching "Ctrl-N".ToUpper().

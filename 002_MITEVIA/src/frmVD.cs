@@ -168,7 +168,7 @@ namespace MITEVIA
                             string vdText = string.Format("Drive Group: {0}, {1}", id, RAID.GetLevelName(level));
                             // Level values of 4 and above are treated as spanned here and again
                             // when the drives are listed by span.
-                            vdText = (int)level >= 4 ? "Spanned " + vdText : vdText; // Check if its spanned
+                            vdText = level >= RAIDLevel.RAID10 ? "Spanned " + vdText : vdText; // Check if its spanned
 
                             xmlWriter.WriteStartElement("node"); // Node start
 
@@ -214,7 +214,7 @@ namespace MITEVIA
                             // value is 0 or no member is online, and Yellow otherwise. ShowGroup
                             // uses the same rule to report Offline or Degraded.
                             if (vdGroup.Configuration.PhysicalDrives.Any(d => !d.Online))
-                                xmlWriter.WriteAttributeString("textColor", ((int)level == 0 || vdGroup.Configuration.PhysicalDrives.Count(d => d.Online) == 0) ? "DarkRed" : "Yellow");
+                                xmlWriter.WriteAttributeString("textColor", (level == RAIDLevel.RAID0 || vdGroup.Configuration.PhysicalDrives.Count(d => d.Online) == 0) ? "DarkRed" : "Yellow");
 
                             xmlWriter.WriteEndElement(); // Node End
 
@@ -232,7 +232,7 @@ namespace MITEVIA
 
                             xmlWriter.WriteAttributeString("textColor", "Cyan");
 
-                            if ((int)level >= 4) // Check if spanned
+                            if (level >= RAIDLevel.RAID10) // Check if spanned
                             {
                                 // Members are grouped by their DriveGroup.Span value, and each
                                 // span becomes a child node listed in ascending span order.
@@ -331,7 +331,7 @@ namespace MITEVIA
                             xmlWriter.WriteAttributeString("onF2Key", "showOperations@virtualDrive");
 
                             if (vdGroup.Configuration.PhysicalDrives.Any(d => !d.Online))
-                                xmlWriter.WriteAttributeString("textColor", ((int)level == 0 || vdGroup.Configuration.PhysicalDrives.Count(d => d.Online) == 0) ? "DarkRed" : "Yellow");
+                                xmlWriter.WriteAttributeString("textColor", (level == RAIDLevel.RAID0 || vdGroup.Configuration.PhysicalDrives.Count(d => d.Online) == 0) ? "DarkRed" : "Yellow");
 
                             xmlWriter.WriteEndElement(); // Node End
 
@@ -1619,7 +1619,7 @@ namespace MITEVIA
                         xmlWriter.WriteAttributeString("text", "Manage Ded. HS");
                         // Dedicated spares are not offered for level value 0, matching the
                         // "Unusable" label and the RAID0 return in ApplyHotspare.
-                        if ((int)level == 0) xmlWriter.WriteAttributeString("disabled", "true");
+                        if (level == RAIDLevel.RAID0) xmlWriter.WriteAttributeString("disabled", "true");
 
                         xmlWriter.WriteAttributeString("onEnterKey", "addHotSpare");
 

@@ -124,10 +124,10 @@ namespace MITEVIA
                         writer.WriteAttributeString("column" + iter++, " ID,-11");
                         writer.WriteAttributeString("column" + iter++, "Type,-9");
                         writer.WriteAttributeString("column" + iter++, "Size   ,10");
-                        // The SPN header is written only for levels whose enum value is 4 or more.
+                        // The SPN header is written only for RAID10 and the levels after it.
                         // For other levels it is empty, and MarkDrive's span branch relies on
                         // txtSpan reading "N/A" for them.
-                        writer.WriteAttributeString("column" + iter++, ((int)m_RAIDLevel >= 4 ? "SPN" : "") + ",-3");
+                        writer.WriteAttributeString("column" + iter++, (m_RAIDLevel >= RAIDLevel.RAID10 ? "SPN" : "") + ",-3");
                         writer.WriteAttributeString("column" + iter++, "#,-3");
                         writer.WriteAttributeString("column" + iter++, "Capable,-7");
 
@@ -147,7 +147,7 @@ namespace MITEVIA
                                     writer.WriteAttributeString("column" + iter++, att);
                                     att = StaticMethods.FormatBytes(ulong.Parse(drive.DriveCapacity), "{0:0.00} {1}");
                                     writer.WriteAttributeString("column" + iter++, att);
-                                    att = (int)m_RAIDLevel >= 4 ? "--" : "";
+                                    att = m_RAIDLevel >= RAIDLevel.RAID10 ? "--" : "";
                                     writer.WriteAttributeString("column" + iter++, att);
                                     att = "--";
                                     writer.WriteAttributeString("column" + iter++, att);
