@@ -650,7 +650,7 @@ Partial Public Class Form1
     ''' 5. If no flag is set, nothing is assigned and only the panel is hidden and the menu
     ''' recolored.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnHotSpareYes.Click
+    Private Sub btnHotSpareYes_Click(sender As Object, e As EventArgs) Handles btnHotSpareYes.Click
 
         pnlHotSpare.Visible = False
 
@@ -688,7 +688,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button4_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnHotSpareYes.GotFocus
+    Private Sub btnHotSpareYes_GotFocus(sender As System.Object, e As System.EventArgs) Handles btnHotSpareYes.GotFocus
         btnHotSpareYes.ForeColor = Color.MediumBlue
         btnHotSpareYes.BackColor = Color.Silver
     End Sub

@@ -3,12 +3,12 @@ Partial Public Class Form1
 
 #Region "Initialize"
 
-    Private Sub Button4_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareYes.LostFocus
+    Private Sub btnHotSpareYes_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareYes.LostFocus
         btnHotSpareYes.ForeColor = Color.White
         btnHotSpareYes.BackColor = Color.MediumBlue
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.Click
+    Private Sub btnHotSpareNo_Click(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.Click
         pnlHotSpare.Visible = False
 
         ' Focus returns to the first port, checked from 2 to 5, whose hsp flag is set. Only that
@@ -31,13 +31,13 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button3_GotFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.GotFocus
+    Private Sub btnHotSpareNo_GotFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.GotFocus
         btnHotSpareNo.ForeColor = Color.MediumBlue
         btnHotSpareNo.BackColor = Color.Silver
     End Sub
 
 
-    Private Sub Button3_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.LostFocus
+    Private Sub btnHotSpareNo_LostFocus(sender As Object, e As System.EventArgs) Handles btnHotSpareNo.LostFocus
         btnHotSpareNo.ForeColor = Color.White
         btnHotSpareNo.BackColor = Color.MediumBlue
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' screen. GotFocus highlights the entry and shows its description. LostFocus keeps the Silver
     ''' back colour while the flag is 1, so the entry whose screen is open stays marked.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnConifgure.Click
+    Private Sub btnConifgure_Click(sender As Object, e As EventArgs) Handles btnConifgure.Click
 
         pnlConfigure.Visible = True
         pnlConfigure.BringToFront()

@@ -278,10 +278,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is bound to btnExitYes, so confirming the exit prompt closes
-    ''' the whole form.
+    ''' Confirming the exit prompt closes the whole form.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnExitYes.Click
+    Private Sub btnExitYes_Click(sender As Object, e As EventArgs) Handles btnExitYes.Click
         Me.Close()
     End Sub
 
