@@ -564,12 +564,12 @@ Partial Public Class Form1
                         If easySelectBoolean2 Mod 2 = 0 Then
                             ' The suffix is the drive's position in the new array. With vd0 = 0,
                             ' selecting port 3 and then port 5 labels them "ONLIN A00-00" and
-                            ' "ONLIN A00-01". Deselecting decrements the counter, so the next
-                            ' selection reuses that number.
+                            ' "ONLIN A00-01". Deselecting frees that number, and the next
+                            ' selection takes the lowest number not in use.
                             If vd0 = 0 Then
-                                btnPort2.Text = "ONLIN A00-0" & easySelectCounter.ToString
+                                btnPort2.Text = "ONLIN A00-0" & FreeArrayPosition("ONLIN A00-0")
                             ElseIf vd1 = 0 Then
-                                btnPort2.Text = "ONLIN A01-0" & easySelectCounter.ToString
+                                btnPort2.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
                             easySelectCounter += 1
                             easySelectBoolean2 += 1
@@ -596,9 +596,9 @@ Partial Public Class Form1
                     If port3Lock = 0 Then
                         If easySelectBoolean3 Mod 2 = 0 Then
                             If vd0 = 0 Then
-                                btnPort3.Text = "ONLIN A00-0" & easySelectCounter.ToString
+                                btnPort3.Text = "ONLIN A00-0" & FreeArrayPosition("ONLIN A00-0")
                             ElseIf vd1 = 0 Then
-                                btnPort3.Text = "ONLIN A01-0" & easySelectCounter.ToString
+                                btnPort3.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
                             easySelectCounter += 1
                             easySelectBoolean3 += 1
@@ -622,9 +622,9 @@ Partial Public Class Form1
                     If port4Lock = 0 Then
                         If easySelectBoolean4 Mod 2 = 0 Then
                             If vd0 = 0 Then
-                                btnPort4.Text = "ONLIN A00-0" & easySelectCounter.ToString
+                                btnPort4.Text = "ONLIN A00-0" & FreeArrayPosition("ONLIN A00-0")
                             ElseIf vd1 = 0 Then
-                                btnPort4.Text = "ONLIN A01-0" & easySelectCounter.ToString
+                                btnPort4.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
                             easySelectCounter += 1
                             easySelectBoolean4 += 1
@@ -648,9 +648,9 @@ Partial Public Class Form1
                     If port5Lock = 0 Then
                         If easySelectBoolean5 Mod 2 = 0 Then
                             If vd0 = 0 Then
-                                btnPort5.Text = "ONLIN A00-0" & easySelectCounter.ToString
+                                btnPort5.Text = "ONLIN A00-0" & FreeArrayPosition("ONLIN A00-0")
                             ElseIf vd1 = 0 Then
-                                btnPort5.Text = "ONLIN A01-0" & easySelectCounter.ToString
+                                btnPort5.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
                             easySelectCounter += 1
                             easySelectBoolean5 += 1
@@ -1215,5 +1215,13 @@ Partial Public Class Form1
             lblAdapter0.ForeColor = Color.Yellow
         End If
     End Sub
+
+    Private Function FreeArrayPosition(ByVal prefix As String) As String
+        Dim position As Integer = 0
+        While btnPort2.Text = prefix & position.ToString Or btnPort3.Text = prefix & position.ToString Or btnPort4.Text = prefix & position.ToString Or btnPort5.Text = prefix & position.ToString
+            position += 1
+        End While
+        Return position.ToString
+    End Function
 
 End Class

@@ -130,6 +130,9 @@ Public Class Form1Tests
         SelectDrives(3)
         Assert.Equal("READY", C("btnPort3").Text)
         Assert.Equal(1, Field("selected"))
+        SelectDrives(4)
+        Assert.Equal("ONLIN A00-00", C("btnPort4").Text)
+        Assert.Equal("ONLIN A00-01", C("btnPort5").Text)
         Key(Keys.Escape)
         Assert.False(Shown("pnlEasyConfig"))
     End Sub
