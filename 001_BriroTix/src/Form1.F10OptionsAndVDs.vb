@@ -402,7 +402,6 @@ Partial Public Class Form1
             pnlColor2.BackColor = Color.Yellow
             ' When nothing changed, the state saved by LoadNewConfigure is put back.
             ReloadEasyConfig()
-            easySelectCounter = 0
             easySelectBoolean2 = 0
             easySelectBoolean3 = 0
             easySelectBoolean4 = 0

@@ -54,7 +54,6 @@ Partial Public Class Form1
         lblConfig.ForeColor = Color.Yellow
         pnlColor2.BackColor = Color.Yellow
         easyConfig = 0
-        easySelectCounter = 0
         easySelectBoolean2 = 0
         easySelectBoolean3 = 0
         easySelectBoolean4 = 0
@@ -145,7 +144,6 @@ Partial Public Class Form1
         newconfig = 0
         btnNewConfig.BackColor = Color.MediumBlue
         btnNewConfig.ForeColor = Color.White
-        easySelectCounter = 0
         hspChanges = 0
         easySelectBoolean2 = 0
         easySelectBoolean3 = 0
@@ -385,7 +383,6 @@ Partial Public Class Form1
             port5Lock = 1
         End If
 
-        easySelectCounter = 0
 
         ' The first accepted disk fills the Object fields without a suffix, and any later one
         ' fills the fields ending in 1, so only two disks are held. Each disk has its own meta

@@ -192,9 +192,7 @@ Partial Public Class Form1
                 ElseIf hspChanges <= 0 Then
                     lblConfig.ForeColor = Color.Yellow
                     pnlColor2.BackColor = Color.Yellow
-                    ' Leaving without changes clears the selection position and the parity flags,
-                    ' so the next selection starts again at position 00.
-                    easySelectCounter = 0
+                    ' Leaving without changes clears the parity flags.
                     easySelectBoolean2 = 0
                     easySelectBoolean3 = 0
                     easySelectBoolean4 = 0
@@ -571,7 +569,6 @@ Partial Public Class Form1
                             ElseIf vd1 = 0 Then
                                 btnPort2.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
-                            easySelectCounter += 1
                             easySelectBoolean2 += 1
                             port2Select = 1
                             ' selected counts the chosen drives. F10 needs at least two, and the
@@ -579,7 +576,6 @@ Partial Public Class Form1
                             selected += 1
                         Else
                             btnPort2.Text = "READY"
-                            easySelectCounter -= 1
                             easySelectBoolean2 += 1
                             port2Select = 0
                             selected -= 1
@@ -600,13 +596,11 @@ Partial Public Class Form1
                             ElseIf vd1 = 0 Then
                                 btnPort3.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
-                            easySelectCounter += 1
                             easySelectBoolean3 += 1
                             port3Select = 1
                             selected += 1
                         Else
                             btnPort3.Text = "READY"
-                            easySelectCounter -= 1
                             easySelectBoolean3 += 1
                             port3Select = 0
                             selected -= 1
@@ -626,13 +620,11 @@ Partial Public Class Form1
                             ElseIf vd1 = 0 Then
                                 btnPort4.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
-                            easySelectCounter += 1
                             easySelectBoolean4 += 1
                             port4Select = 1
                             selected += 1
                         Else
                             btnPort4.Text = "READY"
-                            easySelectCounter -= 1
                             easySelectBoolean4 += 1
                             port4Select = 0
                             selected -= 1
@@ -652,13 +644,11 @@ Partial Public Class Form1
                             ElseIf vd1 = 0 Then
                                 btnPort5.Text = "ONLIN A01-0" & FreeArrayPosition("ONLIN A01-0")
                             End If
-                            easySelectCounter += 1
                             easySelectBoolean5 += 1
                             port5Select = 1
                             selected += 1
                         Else
                             btnPort5.Text = "READY"
-                            easySelectCounter -= 1
                             easySelectBoolean5 += 1
                             port5Select = 0
                             selected -= 1

@@ -117,7 +117,6 @@ Partial Public Class Form1
     Dim port3Lock As Object = 0
     Dim port4Lock As Object = 0
     Dim port5Lock As Object = 0
-    Dim easySelectCounter As Object = 0
     Dim easySelectBoolean2 As Object = 0
     Dim easySelectBoolean3 As Object = 0
     Dim easySelectBoolean4 As Object = 0
